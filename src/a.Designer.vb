@@ -26,6 +26,7 @@ Partial Class a
         Me.b_btn = New System.Windows.Forms.Button
         Me.c_btn = New System.Windows.Forms.Button
         Me.About_btn = New System.Windows.Forms.Button
+        Me.Mychord_txt = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
         'Label1
@@ -82,11 +83,19 @@ Partial Class a
         Me.About_btn.Text = "&About"
         Me.About_btn.UseVisualStyleBackColor = True
         '
+        'Mychord_txt
+        '
+        Me.Mychord_txt.Location = New System.Drawing.Point(175, 127)
+        Me.Mychord_txt.Name = "Mychord_txt"
+        Me.Mychord_txt.Size = New System.Drawing.Size(31, 20)
+        Me.Mychord_txt.TabIndex = 5
+        '
         'a
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(299, 156)
+        Me.Controls.Add(Me.Mychord_txt)
         Me.Controls.Add(Me.About_btn)
         Me.Controls.Add(Me.c_btn)
         Me.Controls.Add(Me.b_btn)
@@ -106,5 +115,6 @@ Partial Class a
     Friend WithEvents b_btn As System.Windows.Forms.Button
     Friend WithEvents c_btn As System.Windows.Forms.Button
     Friend WithEvents About_btn As System.Windows.Forms.Button
+    Friend WithEvents Mychord_txt As System.Windows.Forms.TextBox
 
 End Class

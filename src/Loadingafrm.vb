@@ -1,0 +1,3 @@
+Public Class Loadingafrm
+
+End Class
