@@ -183,6 +183,7 @@ Public Class Form1
         Dim bg As Image
         bg = Me.BackgroundImage
         Me.BackgroundImage = Nothing
+        Dim btnsize As Size = Button3.Size
 
         Button1.Visible = False
         Button2.Visible = False
@@ -201,8 +202,8 @@ Public Class Form1
 
         Button1.Visible = True
         Button2.Visible = True
-        Button3.Height = 29
-        Button3.Width = 64
+        Button3.Height = btnsize.Height
+        Button3.Width = btnsize.Width
         CheckBox1.Visible = True
         LinkLabel1.Visible = True
         ' This restores the same label pairing that Button1_Click uses.
