@@ -40,7 +40,7 @@ Partial Class Loadingafrm
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "Loadingafrm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Chord Finder"
+        Me.Text = "Loading"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
