@@ -194,8 +194,8 @@ Public Class Form1
         If Label1.Visible = True Then Label1.Visible = False
         If Label2.Visible = True Then Label2.Visible = False
 
-        ' This gives the window time to repaint without the controls before Alt+PrintScreen copies
-        ' it.
+        ' The window repaints without the controls before Alt+PrintScreen copies it.
+        Me.Refresh()
         System.Threading.Thread.Sleep(50)
 
         SendKeys.SendWait("%{PRTSC}")
