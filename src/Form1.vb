@@ -12,7 +12,7 @@ Public Class Form1
         Dim im_Pfad As String = Environment.CurrentDirectory
         Dim Line As String
         Dim datei As System.IO.StreamReader
-        Dim datflow As System.IO.FileStream
+        Dim datflow As System.IO.FileStream = Nothing
         Dim fov As Integer
         Dim forx As Integer
         Try
@@ -40,8 +40,12 @@ Public Class Form1
                 Modelist.Items.Add(modus(forx) & " ")
                 Modelist.AutoCompleteCustomSource.Add(modus(forx) & " ")
             Next forx
-        Catch e As Exception
+        Catch e As IO.FileNotFoundException
             MsgBox("'Chords.ini' not found")
+        Catch e As Exception
+            MsgBox("'Chords.ini' could not be read")
+        Finally
+            If datflow IsNot Nothing Then datflow.Close()
         End Try
     End Sub
 
