@@ -16,24 +16,28 @@ Module Module1
         a.a_cmbx.Items.Clear()
 
         conn.Open()
-        ' One query per number; missing chord_no values add nothing, so items follow chord_no
-        ' order.
-        For i = 1 To ChordsMaxRange
+        Try
+            ' One query per number; missing chord_no values add nothing, so items follow chord_no
+            ' order.
+            For i = 1 To ChordsMaxRange
 
-            comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord_no = @chord_no;", Conn)
-            comm.Parameters.AddWithValue("@chord_no", CStr(i))
-            rdr = comm.ExecuteReader
-            While rdr.Read
+                comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord_no = @chord_no;", Conn)
+                comm.Parameters.AddWithValue("@chord_no", CStr(i))
+                rdr = comm.ExecuteReader
+                While rdr.Read
 
-                a.a_cmbx.Items.Add(rdr.Item(0))
+                    a.a_cmbx.Items.Add(rdr.Item(0))
 
 
-            End While
-        Next
+                End While
+                rdr.Close()
+            Next
 
         
 
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
     End Sub
 

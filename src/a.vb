@@ -8,33 +8,39 @@ Public Class a
         Loadingafrm.Show()
         Loadingafrm.Refresh()
 
-        conn.Open()
+        Try
+            conn.Open()
 
-        ' The highest chord_no bounds the loop in conlist, so this must run before it; an empty
-        ' table leaves ChordsMaxRange at 0 and the list empty.
-        comm = New SqlCeCommand("SELECT TOP 1 chord_no FROM tblChords ORDER BY chord_no DESC;", conn)
-        rdr = comm.ExecuteReader
+            ' The highest chord_no bounds the loop in conlist, so this must run before it; an empty
+            ' table leaves ChordsMaxRange at 0 and the list empty.
+            comm = New SqlCeCommand("SELECT TOP 1 chord_no FROM tblChords ORDER BY chord_no DESC;", conn)
+            rdr = comm.ExecuteReader
 
-        While rdr.Read
+            While rdr.Read
 
-            ChordsMaxRange = rdr.Item(0)
+                ChordsMaxRange = rdr.Item(0)
 
-        End While
+            End While
+            rdr.Close()
 
-        comm = New SqlCeCommand("SELECT TOP 1 chord FROM tblChords ORDER BY chord DESC;", conn)
-        rdr = comm.ExecuteReader
+            comm = New SqlCeCommand("SELECT TOP 1 chord FROM tblChords ORDER BY chord DESC;", conn)
+            rdr = comm.ExecuteReader
 
-        While rdr.Read
+            While rdr.Read
 
-            Mychord_txt.Text = rdr.Item(0)
+                Mychord_txt.Text = rdr.Item(0)
 
-        End While
+            End While
+            rdr.Close()
 
-        conn.Close()
+            conn.Close()
 
-        conlist()
+            conlist()
 
-        Loadingafrm.Close()
+        Finally
+            conn.Close()
+            Loadingafrm.Close()
+        End Try
 
        
     End Sub
@@ -43,28 +49,33 @@ Public Class a
 
         conn.Open()
 
-        ' Text is replaced only on a match; otherwise the previous chord stays shown.
-        comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord = @chord;", conn)
-        comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
-        rdr = comm.ExecuteReader
+        Try
+            ' Text is replaced only on a match; otherwise the previous chord stays shown.
+            comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord = @chord;", conn)
+            comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
+            rdr = comm.ExecuteReader
 
-        While rdr.Read
+            While rdr.Read
 
-            a_txt.Text = rdr.Item(0)
+                a_txt.Text = rdr.Item(0)
 
-        End While
+            End While
+            rdr.Close()
 
-        comm = New SqlCeCommand("SELECT info FROM tblChords WHERE chord = @chord;", conn)
-        comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
-        rdr = comm.ExecuteReader
-        While rdr.Read
+            comm = New SqlCeCommand("SELECT info FROM tblChords WHERE chord = @chord;", conn)
+            comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
+            rdr = comm.ExecuteReader
+            While rdr.Read
 
-            ' Each matching info row appends on its own line below the name.
-            a_txt.Text = a_txt.Text & vbNewLine & rdr.Item(0)
+                ' Each matching info row appends on its own line below the name.
+                a_txt.Text = a_txt.Text & vbNewLine & rdr.Item(0)
 
-        End While
+            End While
+            rdr.Close()
 
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
        
     End Sub

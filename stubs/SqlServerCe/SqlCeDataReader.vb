@@ -10,6 +10,10 @@ Public Class SqlCeDataReader
         Return Inner.Read()
     End Function
 
+    Public Sub Close()
+        Inner.Close()
+    End Sub
+
     Public ReadOnly Property Item(ByVal index As Integer) As Object
         Get
             Return Inner(index)
