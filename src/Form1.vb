@@ -76,10 +76,8 @@ Public Class Form1
         Dim rootx As Integer
         Dim modex As Integer
         Dim cut As Integer
-        Dim lasty As Integer
         Dim fory As Integer
         Dim midy As Integer
-        Dim cy As Integer
 
         If Rootlist1.Visible = True Then
             rootx = Rootlist1.SelectedIndex
@@ -152,7 +150,6 @@ Public Class Form1
         ' dashes. For example, "-1-5-8-" splits into 5 parts, UBound is 4, and maxi is 3 notes.
         maxi = UBound(Split(Probe, "-")) - 1
 
-        cy = 0
         Dim x As Integer
 
         For midy = 1 To maxi
