@@ -15,7 +15,7 @@ Module Module1
         ' Cleared first so a repeat call does not duplicate entries.
         a.a_cmbx.Items.Clear()
 
-        conn.Open()
+        Conn.Open()
         Try
             ' One query per number; missing chord_no values add nothing, so items follow chord_no
             ' order.
@@ -36,7 +36,7 @@ Module Module1
         
 
         Finally
-            conn.Close()
+            Conn.Close()
         End Try
 
     End Sub

@@ -9,11 +9,11 @@ Public Class a
         Loadingafrm.Refresh()
 
         Try
-            conn.Open()
+            Conn.Open()
 
             ' The highest chord_no bounds the loop in conlist, so this must run before it; an empty
             ' table leaves ChordsMaxRange at 0 and the list empty.
-            comm = New SqlCeCommand("SELECT TOP 1 chord_no FROM tblChords ORDER BY chord_no DESC;", conn)
+            comm = New SqlCeCommand("SELECT TOP 1 chord_no FROM tblChords ORDER BY chord_no DESC;", Conn)
             rdr = comm.ExecuteReader
 
             While rdr.Read
@@ -23,7 +23,7 @@ Public Class a
             End While
             rdr.Close()
 
-            comm = New SqlCeCommand("SELECT TOP 1 chord FROM tblChords ORDER BY chord DESC;", conn)
+            comm = New SqlCeCommand("SELECT TOP 1 chord FROM tblChords ORDER BY chord DESC;", Conn)
             rdr = comm.ExecuteReader
 
             While rdr.Read
@@ -33,12 +33,12 @@ Public Class a
             End While
             rdr.Close()
 
-            conn.Close()
+            Conn.Close()
 
             conlist()
 
         Finally
-            conn.Close()
+            Conn.Close()
             Loadingafrm.Close()
         End Try
 
@@ -47,11 +47,11 @@ Public Class a
 
     Private Sub b_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_btn.Click
 
-        conn.Open()
+        Conn.Open()
 
         Try
             ' Text is replaced only on a match; otherwise the previous chord stays shown.
-            comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord = @chord;", conn)
+            comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord = @chord;", Conn)
             comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
             rdr = comm.ExecuteReader
 
@@ -62,7 +62,7 @@ Public Class a
             End While
             rdr.Close()
 
-            comm = New SqlCeCommand("SELECT info FROM tblChords WHERE chord = @chord;", conn)
+            comm = New SqlCeCommand("SELECT info FROM tblChords WHERE chord = @chord;", Conn)
             comm.Parameters.AddWithValue("@chord", a_cmbx.Text)
             rdr = comm.ExecuteReader
             While rdr.Read
@@ -74,7 +74,7 @@ Public Class a
             rdr.Close()
 
         Finally
-            conn.Close()
+            Conn.Close()
         End Try
 
        
