@@ -22,7 +22,7 @@ Module Module1
             For i = 1 To ChordsMaxRange
 
                 comm = New SqlCeCommand("SELECT chord FROM tblChords WHERE chord_no = @chord_no;", Conn)
-                comm.Parameters.AddWithValue("@chord_no", CStr(i))
+                comm.Parameters.AddWithValue("@chord_no", i)
                 rdr = comm.ExecuteReader
                 While rdr.Read
 
